@@ -1,0 +1,128 @@
+Imports System.IO.File
+Imports System.IO
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox201 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox202 As System.Windows.Forms.TextBox
+    Friend WithEvents ListView2 As System.Windows.Forms.ListView
+    Friend WithEvents ListView1 As System.Windows.Forms.ListView
+    Friend WithEvents Process1 As System.Diagnostics.Process
+    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+
+    Public Cltdir As String = System.IO.Directory.GetCurrentDirectory() 'カレントディレクトリ初期化
+    Private MainF As String
+    Private MainNo As Integer = 1
+    Private SubF01 As String = ""
+    Private SubF02 As String = ""
+    Private SubF03 As String = ""
+    Private SubF04 As String = ""
+    Private SubF05 As String = ""
+    Private ch As Boolean '日付選択中を示すフラグ
+    Private ch2 As Boolean = False
+
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' MainNo is set back to 1 before each call, so every list starts from 1 whatever the
+        ' previous call left. The RadioButton2 handler differs only in passing 1 as the second
+        ' argument.
+        MainNo = 1 : Call 顧客リスト(1, 0)
+        MainNo = 1 : Call 顧客リスト(2, 0)
+        MainNo = 1 : Call 顧客リスト(3, 0)
+        MainNo = 1 : Call 顧客リスト(4, 0)
+        MainNo = 1 : Call 顧客リスト(5, 0)
+        MainNo = 1
+    End Sub
+
+    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        MainNo = 1 : Call 顧客リスト(1, 1)
+        MainNo = 1 : Call 顧客リスト(2, 1)
+        MainNo = 1 : Call 顧客リスト(3, 1)
+        MainNo = 1 : Call 顧客リスト(4, 1)
+        MainNo = 1 : Call 顧客リスト(5, 1)
+        MainNo = 1
+    End Sub
+
+    Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Set on any change, including ones made from code. Nothing in this file clears it.
+        ch = True
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If CheckBox1.Checked = True Then
+            DateTimePicker1.Enabled = True
+        Else
+            DateTimePicker1.Enabled = False
+        End If
+    End Sub
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub ListView1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Dim filenameList As String
+        Dim filenameDir As String
+        ' This runs before On Error Resume Next, so an item must be selected here or the exception
+        ' escapes.
+        filenameList = MainF & "\" & TextBox202.Text & "\" & TextBox201.Text & "\書類\" & ListView1.SelectedItems.Item(0).Text
+        ' Drops the last six characters to try a folder first, e.g. "...\書類\abc123456" gives
+        ' "...\書類\abc". The fixed separators and "\書類\" keep the path at least six long.
+        filenameDir = filenameList.Substring(0, filenameList.Length - 6)
+        ' From here a failed Exists or Start is skipped without any message.
+        On Error Resume Next
+
+        ' A folder match wins over a file with the full name.
+        If Directory.Exists(filenameDir) Then
+            Process1.StartInfo.FileName = filenameDir
+            Process1.Start()
+        ElseIf File.Exists(filenameList) Then
+            Process1.StartInfo.FileName = filenameList
+            Process1.Start()
+        End If
+    End Sub
+
+    Private Sub ListView2_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        Dim filenameList As String
+        Dim filenameDir As String
+        filenameList = MainF & "\" & TextBox202.Text & "\" & TextBox201.Text & "\写真\" & ListView2.SelectedItems.Item(0).Text
+        ' Same six-character trim as the document list above.
+        filenameDir = filenameList.Substring(0, filenameList.Length - 6)
+        On Error Resume Next
+
+        If Directory.Exists(filenameDir) Then
+            Process1.StartInfo.FileName = filenameDir
+            Process1.Start()
+        ElseIf File.Exists(filenameList) Then
+            Process1.StartInfo.FileName = filenameList
+            Process1.Start()
+        End If
+    End Sub
+
+
+    Private Sub Label34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        On Error Resume Next
+        Process1.StartInfo.FileName = "http://www.softmaker.example/soft/100.html"
+        Process1.Start()
+    End Sub
+
+    Private Sub ListView1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub label_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim LL As System.Windows.Forms.Label
+        LL = CType(sender, System.Windows.Forms.Label)
+        ' The sender's Tag must hold integer text for CInt. No lower bound is applied to MainNo
+        ' here.
+        MainNo = MainNo - 5
+        Call 顧客リスト(CInt(LL.Tag.ToString), 0)
+    End Sub
+
+    Private Sub label_Click2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim LL As System.Windows.Forms.Label
+        LL = CType(sender, System.Windows.Forms.Label)
+        MainNo = MainNo + 5
+        Call 顧客リスト(CInt(LL.Tag.ToString), 0)
+    End Sub
+End Class
