@@ -388,7 +388,7 @@ Partial Public Class Form1
         ch = False
         ' On hide, the picker is reset to now.
         If atesaki.Visible = False Then
-            DateTimePicker1.Text = Now
+            DateTimePicker1.Value = Now
         End If
     End Sub
 

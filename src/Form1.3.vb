@@ -21,6 +21,18 @@ Partial Public Class Form1
     Private SubF05 As String = ""
     Private ch As Boolean '日付選択中を示すフラグ
     Private ch2 As Boolean = False
+    Private txt201 As String '読み込んだ顧客名称
+    Private No3 As Integer 'ComboBox2 が埋める分類の欄
+
+    ''' <summary>
+    ''' Hides the four panels before one of them is shown.
+    ''' </summary>
+    Private Sub vsb()
+        atesaki.Visible = False
+        shinki.Visible = False
+        settei.Visible = False
+        sentaku.Visible = False
+    End Sub
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' MainNo is set back to 1 before each call, so every list starts from 1 whatever the
