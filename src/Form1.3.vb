@@ -34,7 +34,7 @@ Partial Public Class Form1
         sentaku.Visible = False
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         ' MainNo is set back to 1 before each call, so every list starts from 1 whatever the
         ' previous call left. The RadioButton2 handler differs only in passing 1 as the second
         ' argument.
@@ -46,7 +46,7 @@ Partial Public Class Form1
         MainNo = 1
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         MainNo = 1 : Call 顧客リスト(1, 1)
         MainNo = 1 : Call 顧客リスト(2, 1)
         MainNo = 1 : Call 顧客リスト(3, 1)
@@ -122,7 +122,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub label_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub label_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label45.Click, Label46.Click, Label48.Click, Label50.Click, Label52.Click
         Dim LL As System.Windows.Forms.Label
         LL = CType(sender, System.Windows.Forms.Label)
         ' The sender's Tag must hold integer text for CInt. No lower bound is applied to MainNo
@@ -131,7 +131,7 @@ Partial Public Class Form1
         Call 顧客リスト(CInt(LL.Tag.ToString), 0)
     End Sub
 
-    Private Sub label_Click2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub label_Click2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label44.Click, Label47.Click, Label49.Click, Label51.Click, Label53.Click
         Dim LL As System.Windows.Forms.Label
         LL = CType(sender, System.Windows.Forms.Label)
         MainNo = MainNo + 5

@@ -871,7 +871,7 @@ Partial Class Form1
         Me.Label107.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label107.Location = New System.Drawing.Point(10, 309)
         Me.Label107.Name = "Label107"
-        Me.Label107.Size = New System.Drawing.Size(350, 20)
+        Me.Label107.Size = New System.Drawing.Size(350, 26)
         Me.Label107.TabIndex = 22
         '
         'Label306
@@ -890,7 +890,7 @@ Partial Class Form1
         Me.Label106.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label106.Location = New System.Drawing.Point(10, 259)
         Me.Label106.Name = "Label106"
-        Me.Label106.Size = New System.Drawing.Size(350, 20)
+        Me.Label106.Size = New System.Drawing.Size(350, 26)
         Me.Label106.TabIndex = 19
         '
         'Label305
@@ -909,7 +909,7 @@ Partial Class Form1
         Me.Label105.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label105.Location = New System.Drawing.Point(10, 209)
         Me.Label105.Name = "Label105"
-        Me.Label105.Size = New System.Drawing.Size(350, 20)
+        Me.Label105.Size = New System.Drawing.Size(350, 26)
         Me.Label105.TabIndex = 16
         '
         'Label304
@@ -928,7 +928,7 @@ Partial Class Form1
         Me.Label104.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label104.Location = New System.Drawing.Point(10, 159)
         Me.Label104.Name = "Label104"
-        Me.Label104.Size = New System.Drawing.Size(350, 20)
+        Me.Label104.Size = New System.Drawing.Size(350, 26)
         Me.Label104.TabIndex = 13
         '
         'Label303
@@ -947,7 +947,7 @@ Partial Class Form1
         Me.Label103.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label103.Location = New System.Drawing.Point(10, 109)
         Me.Label103.Name = "Label103"
-        Me.Label103.Size = New System.Drawing.Size(350, 20)
+        Me.Label103.Size = New System.Drawing.Size(350, 26)
         Me.Label103.TabIndex = 10
         '
         'lp01
@@ -955,7 +955,7 @@ Partial Class Form1
         Me.lp01.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lp01.Location = New System.Drawing.Point(196, 367)
         Me.lp01.Name = "lp01"
-        Me.lp01.Size = New System.Drawing.Size(140, 20)
+        Me.lp01.Size = New System.Drawing.Size(140, 26)
         Me.lp01.TabIndex = 9
         Me.lp01.Text = "0/0ページ"
         Me.lp01.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1000,7 +1000,7 @@ Partial Class Form1
         Me.Label102.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label102.Location = New System.Drawing.Point(10, 58)
         Me.Label102.Name = "Label102"
-        Me.Label102.Size = New System.Drawing.Size(350, 20)
+        Me.Label102.Size = New System.Drawing.Size(350, 26)
         Me.Label102.TabIndex = 4
         '
         'Label301
@@ -1028,7 +1028,7 @@ Partial Class Form1
         Me.Label101.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label101.Location = New System.Drawing.Point(9, 7)
         Me.Label101.Name = "Label101"
-        Me.Label101.Size = New System.Drawing.Size(350, 20)
+        Me.Label101.Size = New System.Drawing.Size(350, 26)
         Me.Label101.TabIndex = 0
         '
         'ShapeContainer1
@@ -1183,7 +1183,7 @@ Partial Class Form1
         Me.Label2107.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label2107.Location = New System.Drawing.Point(11, 314)
         Me.Label2107.Name = "Label2107"
-        Me.Label2107.Size = New System.Drawing.Size(350, 20)
+        Me.Label2107.Size = New System.Drawing.Size(350, 26)
         Me.Label2107.TabIndex = 46
         '
         'Label2306
@@ -1210,7 +1210,7 @@ Partial Class Form1
         Me.Label2106.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label2106.Location = New System.Drawing.Point(11, 264)
         Me.Label2106.Name = "Label2106"
-        Me.Label2106.Size = New System.Drawing.Size(350, 20)
+        Me.Label2106.Size = New System.Drawing.Size(350, 26)
         Me.Label2106.TabIndex = 43
         '
         'Label2305
@@ -1237,7 +1237,7 @@ Partial Class Form1
         Me.Label2105.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label2105.Location = New System.Drawing.Point(11, 214)
         Me.Label2105.Name = "Label2105"
-        Me.Label2105.Size = New System.Drawing.Size(350, 20)
+        Me.Label2105.Size = New System.Drawing.Size(350, 26)
         Me.Label2105.TabIndex = 40
         '
         'Label2304
@@ -1264,7 +1264,7 @@ Partial Class Form1
         Me.Label2104.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label2104.Location = New System.Drawing.Point(11, 164)
         Me.Label2104.Name = "Label2104"
-        Me.Label2104.Size = New System.Drawing.Size(350, 20)
+        Me.Label2104.Size = New System.Drawing.Size(350, 26)
         Me.Label2104.TabIndex = 37
         '
         'Label2303
@@ -1291,7 +1291,7 @@ Partial Class Form1
         Me.Label2103.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label2103.Location = New System.Drawing.Point(11, 114)
         Me.Label2103.Name = "Label2103"
-        Me.Label2103.Size = New System.Drawing.Size(350, 20)
+        Me.Label2103.Size = New System.Drawing.Size(350, 26)
         Me.Label2103.TabIndex = 34
         '
         'lp02
@@ -1299,7 +1299,7 @@ Partial Class Form1
         Me.lp02.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lp02.Location = New System.Drawing.Point(202, 372)
         Me.lp02.Name = "lp02"
-        Me.lp02.Size = New System.Drawing.Size(140, 20)
+        Me.lp02.Size = New System.Drawing.Size(140, 26)
         Me.lp02.TabIndex = 33
         Me.lp02.Text = "0/0ページ"
         Me.lp02.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1348,7 +1348,7 @@ Partial Class Form1
         Me.Label2102.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label2102.Location = New System.Drawing.Point(11, 63)
         Me.Label2102.Name = "Label2102"
-        Me.Label2102.Size = New System.Drawing.Size(350, 20)
+        Me.Label2102.Size = New System.Drawing.Size(350, 26)
         Me.Label2102.TabIndex = 28
         '
         'Label2301
@@ -1375,7 +1375,7 @@ Partial Class Form1
         Me.Label2101.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label2101.Location = New System.Drawing.Point(10, 12)
         Me.Label2101.Name = "Label2101"
-        Me.Label2101.Size = New System.Drawing.Size(350, 20)
+        Me.Label2101.Size = New System.Drawing.Size(350, 26)
         Me.Label2101.TabIndex = 25
         '
         'ShapeContainer2
@@ -1529,7 +1529,7 @@ Partial Class Form1
         Me.Label3107.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label3107.Location = New System.Drawing.Point(11, 314)
         Me.Label3107.Name = "Label3107"
-        Me.Label3107.Size = New System.Drawing.Size(350, 20)
+        Me.Label3107.Size = New System.Drawing.Size(350, 26)
         Me.Label3107.TabIndex = 46
         '
         'Label3306
@@ -1556,7 +1556,7 @@ Partial Class Form1
         Me.Label3106.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label3106.Location = New System.Drawing.Point(11, 264)
         Me.Label3106.Name = "Label3106"
-        Me.Label3106.Size = New System.Drawing.Size(350, 20)
+        Me.Label3106.Size = New System.Drawing.Size(350, 26)
         Me.Label3106.TabIndex = 43
         '
         'Label3305
@@ -1583,7 +1583,7 @@ Partial Class Form1
         Me.Label3105.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label3105.Location = New System.Drawing.Point(11, 214)
         Me.Label3105.Name = "Label3105"
-        Me.Label3105.Size = New System.Drawing.Size(350, 20)
+        Me.Label3105.Size = New System.Drawing.Size(350, 26)
         Me.Label3105.TabIndex = 40
         '
         'Label3304
@@ -1610,7 +1610,7 @@ Partial Class Form1
         Me.Label3104.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label3104.Location = New System.Drawing.Point(11, 164)
         Me.Label3104.Name = "Label3104"
-        Me.Label3104.Size = New System.Drawing.Size(350, 20)
+        Me.Label3104.Size = New System.Drawing.Size(350, 26)
         Me.Label3104.TabIndex = 37
         '
         'Label3303
@@ -1637,7 +1637,7 @@ Partial Class Form1
         Me.Label3103.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label3103.Location = New System.Drawing.Point(11, 114)
         Me.Label3103.Name = "Label3103"
-        Me.Label3103.Size = New System.Drawing.Size(350, 20)
+        Me.Label3103.Size = New System.Drawing.Size(350, 26)
         Me.Label3103.TabIndex = 34
         '
         'lp03
@@ -1645,7 +1645,7 @@ Partial Class Form1
         Me.lp03.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lp03.Location = New System.Drawing.Point(207, 371)
         Me.lp03.Name = "lp03"
-        Me.lp03.Size = New System.Drawing.Size(140, 20)
+        Me.lp03.Size = New System.Drawing.Size(140, 26)
         Me.lp03.TabIndex = 33
         Me.lp03.Text = "0/0ページ"
         Me.lp03.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1694,7 +1694,7 @@ Partial Class Form1
         Me.Label3102.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label3102.Location = New System.Drawing.Point(11, 63)
         Me.Label3102.Name = "Label3102"
-        Me.Label3102.Size = New System.Drawing.Size(350, 20)
+        Me.Label3102.Size = New System.Drawing.Size(350, 26)
         Me.Label3102.TabIndex = 28
         '
         'Label3301
@@ -1721,7 +1721,7 @@ Partial Class Form1
         Me.Label3101.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label3101.Location = New System.Drawing.Point(10, 12)
         Me.Label3101.Name = "Label3101"
-        Me.Label3101.Size = New System.Drawing.Size(350, 20)
+        Me.Label3101.Size = New System.Drawing.Size(350, 26)
         Me.Label3101.TabIndex = 25
         '
         'ShapeContainer3
@@ -1875,7 +1875,7 @@ Partial Class Form1
         Me.Label4107.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label4107.Location = New System.Drawing.Point(11, 314)
         Me.Label4107.Name = "Label4107"
-        Me.Label4107.Size = New System.Drawing.Size(350, 20)
+        Me.Label4107.Size = New System.Drawing.Size(350, 26)
         Me.Label4107.TabIndex = 46
         '
         'Label4306
@@ -1902,7 +1902,7 @@ Partial Class Form1
         Me.Label4106.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label4106.Location = New System.Drawing.Point(11, 264)
         Me.Label4106.Name = "Label4106"
-        Me.Label4106.Size = New System.Drawing.Size(350, 20)
+        Me.Label4106.Size = New System.Drawing.Size(350, 26)
         Me.Label4106.TabIndex = 43
         '
         'Label4305
@@ -1929,7 +1929,7 @@ Partial Class Form1
         Me.Label4105.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label4105.Location = New System.Drawing.Point(11, 214)
         Me.Label4105.Name = "Label4105"
-        Me.Label4105.Size = New System.Drawing.Size(350, 20)
+        Me.Label4105.Size = New System.Drawing.Size(350, 26)
         Me.Label4105.TabIndex = 40
         '
         'Label4304
@@ -1956,7 +1956,7 @@ Partial Class Form1
         Me.Label4104.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label4104.Location = New System.Drawing.Point(11, 164)
         Me.Label4104.Name = "Label4104"
-        Me.Label4104.Size = New System.Drawing.Size(350, 20)
+        Me.Label4104.Size = New System.Drawing.Size(350, 26)
         Me.Label4104.TabIndex = 37
         '
         'Label4303
@@ -1983,7 +1983,7 @@ Partial Class Form1
         Me.Label4103.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label4103.Location = New System.Drawing.Point(11, 114)
         Me.Label4103.Name = "Label4103"
-        Me.Label4103.Size = New System.Drawing.Size(350, 20)
+        Me.Label4103.Size = New System.Drawing.Size(350, 26)
         Me.Label4103.TabIndex = 34
         '
         'lp04
@@ -1991,7 +1991,7 @@ Partial Class Form1
         Me.lp04.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lp04.Location = New System.Drawing.Point(205, 371)
         Me.lp04.Name = "lp04"
-        Me.lp04.Size = New System.Drawing.Size(140, 20)
+        Me.lp04.Size = New System.Drawing.Size(140, 26)
         Me.lp04.TabIndex = 33
         Me.lp04.Text = "0/0ページ"
         Me.lp04.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2040,7 +2040,7 @@ Partial Class Form1
         Me.Label4102.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label4102.Location = New System.Drawing.Point(11, 63)
         Me.Label4102.Name = "Label4102"
-        Me.Label4102.Size = New System.Drawing.Size(350, 20)
+        Me.Label4102.Size = New System.Drawing.Size(350, 26)
         Me.Label4102.TabIndex = 28
         '
         'Label4301
@@ -2067,7 +2067,7 @@ Partial Class Form1
         Me.Label4101.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label4101.Location = New System.Drawing.Point(10, 12)
         Me.Label4101.Name = "Label4101"
-        Me.Label4101.Size = New System.Drawing.Size(350, 20)
+        Me.Label4101.Size = New System.Drawing.Size(350, 26)
         Me.Label4101.TabIndex = 25
         '
         'ShapeContainer4
@@ -2221,7 +2221,7 @@ Partial Class Form1
         Me.Label5107.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label5107.Location = New System.Drawing.Point(11, 314)
         Me.Label5107.Name = "Label5107"
-        Me.Label5107.Size = New System.Drawing.Size(350, 20)
+        Me.Label5107.Size = New System.Drawing.Size(350, 26)
         Me.Label5107.TabIndex = 46
         '
         'Label5306
@@ -2248,7 +2248,7 @@ Partial Class Form1
         Me.Label5106.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label5106.Location = New System.Drawing.Point(11, 264)
         Me.Label5106.Name = "Label5106"
-        Me.Label5106.Size = New System.Drawing.Size(350, 20)
+        Me.Label5106.Size = New System.Drawing.Size(350, 26)
         Me.Label5106.TabIndex = 43
         '
         'Label5305
@@ -2275,7 +2275,7 @@ Partial Class Form1
         Me.Label5105.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label5105.Location = New System.Drawing.Point(11, 214)
         Me.Label5105.Name = "Label5105"
-        Me.Label5105.Size = New System.Drawing.Size(350, 20)
+        Me.Label5105.Size = New System.Drawing.Size(350, 26)
         Me.Label5105.TabIndex = 40
         '
         'Label5304
@@ -2302,7 +2302,7 @@ Partial Class Form1
         Me.Label5104.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label5104.Location = New System.Drawing.Point(11, 164)
         Me.Label5104.Name = "Label5104"
-        Me.Label5104.Size = New System.Drawing.Size(350, 20)
+        Me.Label5104.Size = New System.Drawing.Size(350, 26)
         Me.Label5104.TabIndex = 37
         '
         'Label5303
@@ -2329,7 +2329,7 @@ Partial Class Form1
         Me.Label5103.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label5103.Location = New System.Drawing.Point(11, 114)
         Me.Label5103.Name = "Label5103"
-        Me.Label5103.Size = New System.Drawing.Size(350, 20)
+        Me.Label5103.Size = New System.Drawing.Size(350, 26)
         Me.Label5103.TabIndex = 34
         '
         'lp05
@@ -2337,7 +2337,7 @@ Partial Class Form1
         Me.lp05.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lp05.Location = New System.Drawing.Point(198, 371)
         Me.lp05.Name = "lp05"
-        Me.lp05.Size = New System.Drawing.Size(140, 20)
+        Me.lp05.Size = New System.Drawing.Size(140, 26)
         Me.lp05.TabIndex = 33
         Me.lp05.Text = "0/0ページ"
         Me.lp05.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -2386,7 +2386,7 @@ Partial Class Form1
         Me.Label5102.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label5102.Location = New System.Drawing.Point(11, 63)
         Me.Label5102.Name = "Label5102"
-        Me.Label5102.Size = New System.Drawing.Size(350, 20)
+        Me.Label5102.Size = New System.Drawing.Size(350, 26)
         Me.Label5102.TabIndex = 28
         '
         'Label5301
@@ -2413,7 +2413,7 @@ Partial Class Form1
         Me.Label5101.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label5101.Location = New System.Drawing.Point(10, 12)
         Me.Label5101.Name = "Label5101"
-        Me.Label5101.Size = New System.Drawing.Size(350, 20)
+        Me.Label5101.Size = New System.Drawing.Size(350, 26)
         Me.Label5101.TabIndex = 25
         '
         'ShapeContainer5

@@ -8,21 +8,35 @@ Partial Public Class Form1
 
 
     '*******初期値
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' Both name boxes must hold text before the panel switches. An empty one is refilled with
-        ' its default and given focus.
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If Not 名称確認() Then Return
+        vsb()
+        Label2.Text = "書類の宛先を選んでください。ない場合は新規登録してください。"
+        sentaku.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Both name boxes must hold text before the panel switches. An empty one is refilled with
+    ''' its default and given focus.
+    ''' </summary>
+    Private Function 名称確認() As Boolean
         If TextBox201.Text = "" Then
             MessageBox.Show("任意の名称を入れてください・・・", "お知らせ", MessageBoxButtons.OK)
             TextBox201.Text = txt201
             TextBox201.Focus()
-            Return
+            Return False
         End If
         If TextBox0201.Text = "" Then
             MessageBox.Show("任意の名称を入れてください・・・", "お知らせ", MessageBoxButtons.OK)
             TextBox0201.Text = "顧客名称"
             TextBox0201.Focus()
-            Return
+            Return False
         End If
+        Return True
+    End Function
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If Not 名称確認() Then Return
         vsb()
 
 
@@ -51,19 +65,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' Same check as in Button2_Click before the settings panel opens.
-        If TextBox201.Text = "" Then
-            MessageBox.Show("任意の名称を入れてください・・・", "お知らせ", MessageBoxButtons.OK)
-            TextBox201.Text = txt201
-            TextBox201.Focus()
-            Return
-        End If
-        If TextBox0201.Text = "" Then
-            MessageBox.Show("任意の名称を入れてください・・・", "お知らせ", MessageBoxButtons.OK)
-            TextBox0201.Text = "顧客名称"
-            TextBox0201.Focus()
-            Return
-        End If
+        If Not 名称確認() Then Return
         vsb()
         Label2.Text = "各種設定をしてください。"
         ToolTip1.SetToolTip(PictureBox1, "当ソフトはサンプル工房が全権留保しています。")
@@ -780,7 +782,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Labeltugi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Labeltugi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labeltugi.Click
 
         ' The page number is taken from the label text and converted to a number implicitly. The
         ' result may be 0 or one past the last page; 顧客リスト wraps it.
@@ -789,63 +791,63 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Labelmae_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Labelmae_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Labelmae.Click
 
         MainNo = lp01.Text.Substring(0, lp01.Text.IndexOf("/")) - 1
         顧客リスト(1, 0)
 
     End Sub
 
-    Private Sub Label2401_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label2401_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2401.Click
 
         MainNo = lp02.Text.Substring(0, lp02.Text.IndexOf("/")) - 1
         顧客リスト(2, 0)
 
     End Sub
 
-    Private Sub Label2403_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label2403_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2403.Click
 
         MainNo = lp02.Text.Substring(0, lp02.Text.IndexOf("/")) + 1
         顧客リスト(2, 0)
 
     End Sub
 
-    Private Sub Label3401_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label3401_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3401.Click
 
         MainNo = lp03.Text.Substring(0, lp03.Text.IndexOf("/")) - 1
         顧客リスト(3, 0)
 
     End Sub
 
-    Private Sub Label3403_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label3403_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3403.Click
 
         MainNo = lp03.Text.Substring(0, lp03.Text.IndexOf("/")) + 1
         顧客リスト(3, 0)
 
     End Sub
 
-    Private Sub Label4401_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label4401_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4401.Click
 
         MainNo = lp04.Text.Substring(0, lp04.Text.IndexOf("/")) - 1
         顧客リスト(4, 0)
 
     End Sub
 
-    Private Sub Label4403_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label4403_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4403.Click
 
         MainNo = lp04.Text.Substring(0, lp04.Text.IndexOf("/")) + 1
         顧客リスト(4, 0)
 
     End Sub
 
-    Private Sub Label5401_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label5401_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5401.Click
 
         MainNo = lp05.Text.Substring(0, lp05.Text.IndexOf("/")) - 1
         顧客リスト(5, 0)
 
     End Sub
 
-    Private Sub Label5403_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label5403_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5403.Click
 
         MainNo = lp05.Text.Substring(0, lp05.Text.IndexOf("/")) + 1
         顧客リスト(5, 0)

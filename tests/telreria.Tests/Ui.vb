@@ -43,6 +43,7 @@ Friend Class Workplace
         If Form IsNot Nothing AndAlso Not Form.IsDisposed Then
             Using New Dialogs(DialogResult.No)
                 Form.Close()
+                Application.DoEvents()
             End Using
         End If
         Directory.SetCurrentDirectory(before)
@@ -97,3 +98,10 @@ Friend Class Dialogs
         clock.Dispose()
     End Sub
 End Class
+
+Friend Module Clicks
+    ''' <summary>Clicks a control as the user does, through its Click event.</summary>
+    Sub Click(ByVal target As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+    End Sub
+End Module
