@@ -324,11 +324,6 @@ Partial Public Class Form1
             System.IO.Directory.CreateDirectory(wfstr)
         End If
 
-        ' The folder date is set from the picker, which 宛先読込 loaded from this folder's write time.
-        ' The picker is then reset for the next entry.
-        System.IO.Directory.SetLastWriteTime(wfstr, DateTimePicker1.Value)
-        DateTimePicker1.Value = Now
-
         wfstr = MainF & "\" & Fname2.Text & "\" & Fname1.Text & "\" & Fname1.Text & "_情報.txt"
 
         ' False overwrites the file. Encoding.Default must stay the same as the reader's encoding
@@ -352,6 +347,10 @@ Partial Public Class Form1
         If System.IO.Directory.Exists(wfstr & "\写真") = False Then
             System.IO.Directory.CreateDirectory(wfstr & "\写真")
         End If
+        ' The folder date is set from the picker, which 宛先読込 loaded from this folder's write time,
+        ' once the files inside are written. The picker is then reset for the next entry.
+        System.IO.Directory.SetLastWriteTime(wfstr, DateTimePicker1.Value)
+        DateTimePicker1.Value = Now
 
         MainNo = 1
 
