@@ -675,7 +675,7 @@ Partial Public Class Form1
         リストビュー()
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         On Error Resume Next
         System.Windows.Forms.Clipboard.SetDataObject(TextBox0203.Text, True)
 

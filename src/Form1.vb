@@ -35,7 +35,7 @@ Partial Public Class Form1
         Return True
     End Function
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If Not 名称確認() Then Return
         vsb()
 
