@@ -643,8 +643,8 @@ Partial Public Class Form1
             MessageBox.Show("指定されたファイルはありませんでした。設定しなおしてください。", "お知らせ", MessageBoxButtons.OK)
             Exit Sub
         End If
-        ' ii is one past the last ".", and i is one past the last "\". For "C:\t\a.b.xlsx" the
-        ' extension is ".xlsx" and the base is "a.b".
+        ' ii is one past the last ".", and i is one past the last "\" or "/" (file dialogs give "/" under
+        ' Mono). For "C:\t\a.b.xlsx" the extension is ".xlsx" and the base is "a.b".
         ii = Fname1.LastIndexOf(".") + 1
         If ii = 0 Then
             MessageBox.Show("拡張子のないファイルなので開けませんでした。設定しなおしてください。", "お知らせ", MessageBoxButtons.OK)
@@ -654,7 +654,7 @@ Partial Public Class Form1
         Dim ff As String = Fname1.Substring(ii - 1)
         No = -1
 
-        i = Fname1.LastIndexOf("\") + 1
+        i = Fname1.LastIndexOfAny({"\"c, "/"c}) + 1
 
         wfstr = Fname1.Substring(i, ii - i - 1)
 

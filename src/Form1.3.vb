@@ -72,7 +72,7 @@ Partial Public Class Form1
         InitializeComponent()
     End Sub
 
-    Private Sub ListView1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ListView1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListView1.MouseDoubleClick
         Dim filenameList As String
         Dim filenameDir As String
         ' This runs before On Error Resume Next, so an item must be selected here or the exception
@@ -94,7 +94,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ListView2_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ListView2_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListView2.MouseDoubleClick
         Dim filenameList As String
         Dim filenameDir As String
         filenameList = MainF & "\" & TextBox202.Text & "\" & TextBox201.Text & "\写真\" & ListView2.SelectedItems.Item(0).Text

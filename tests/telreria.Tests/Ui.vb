@@ -100,8 +100,16 @@ Friend Class Dialogs
 End Class
 
 Friend Module Clicks
-    ''' <summary>Clicks a control as the user does, through its Click event.</summary>
+    ''' <summary>Clicks a control as the user does, through its events.</summary>
     Sub Click(ByVal target As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
+        Raise(target, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Sub DoubleClick(ByVal target As Control)
+        Raise(target, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
+    End Sub
+
+    Private Sub Raise(ByVal target As Control, ByVal method As String, ByVal args As EventArgs)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {args})
     End Sub
 End Module
