@@ -683,10 +683,40 @@ Partial Public Class Form1
         Process1.Start()
     End Sub
 
-    Private Sub Button116c_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button116c_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button116c.Click
         On Error Resume Next
         Process1.StartInfo.FileName = "http://www.yahoo.co.jp"
         Process1.Start()
+    End Sub
+
+    Private Sub Button116a_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button116a.Click
+        TextBox3124.Text = "http://maps.google.co.jp/maps?hl=ja&tab=wl"
+    End Sub
+
+    Private Sub Button116b_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button116b.Click
+        TextBox3124.Text = "http://www.mapfan.com/"
+    End Sub
+
+    ''' <summary>
+    ''' Button101 chooses the main folder and Button110 the その他 folder.
+    ''' </summary>
+    Private Sub Button101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button101.Click, Button110.Click
+        Dim box As System.Windows.Forms.TextBox = If(sender Is Button101, TextBox3101, TextBox3118)
+        If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            box.Text = FolderBrowserDialog1.SelectedPath
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Button103..Button109 choose the template file of 書類1..書類7.
+    ''' </summary>
+    Private Sub Button103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button103.Click, Button104.Click, Button105.Click, Button106.Click, Button107.Click, Button108.Click, Button109.Click
+        Dim boxes() As System.Windows.Forms.TextBox = {TextBox3104, TextBox3106, TextBox3108, TextBox3110, TextBox3112, TextBox3114, TextBox3116}
+        Dim box = boxes(Array.IndexOf({Button103, Button104, Button105, Button106, Button107, Button108, Button109}, sender))
+        OpenFileDialog1.FileName = ""
+        If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            box.Text = OpenFileDialog1.FileName
+        End If
     End Sub
 
     Private Sub shorui1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles shorui1.Click

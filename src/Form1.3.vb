@@ -112,7 +112,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Label34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label34.Click
         On Error Resume Next
         Process1.StartInfo.FileName = "http://www.softmaker.example/soft/100.html"
         Process1.Start()

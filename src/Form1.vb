@@ -64,13 +64,13 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click, Button204.Click
         If Not 名称確認() Then Return
         vsb()
         Label2.Text = "各種設定をしてください。"
         ToolTip1.SetToolTip(PictureBox1, "当ソフトはサンプル工房が全権留保しています。")
         ToolTip1.IsBalloon = True
-        Label40.Text = Me.ProductVersion
+        Label40.Text = Application.ProductVersion
         settei.Visible = True
         ch2 = True
 

@@ -38,12 +38,7 @@ Public Class DocumentTests
             Dim form = OpenCustomer(place, folder)
             Dim picked = Template(place, "注文書.txt")
             form.TextBox3118.Text = Path.GetDirectoryName(picked)
-            ' The user types the name into the file dialog and presses its open button.
-            Const Hidden = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-            Using New Dialogs(Sub(dialog)
-                                  CType(GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(form.OpenFileDialog1), ComboBox).Text = picked
-                                  CType(GetType(FileDialog).GetField("openSaveButton", Hidden).GetValue(form.OpenFileDialog1), Button).PerformClick()
-                              End Sub)
+            Using New Dialogs(Sub(dialog) Pick(form.OpenFileDialog1, picked))
                 Click(form.shorui8)
             End Using
             Assert.Single(Directory.GetFiles(Path.Combine(folder, "書類"), "注文書_顧客01_*.txt"))

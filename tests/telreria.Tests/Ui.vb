@@ -91,6 +91,8 @@ Friend Class Dialogs
             End If
         ElseIf onDialog IsNot Nothing Then
             onDialog(open)
+            ' A dialog that was not ready for it yet is tried again on the next tick.
+            If open.Visible Then handled.Remove(open)
         End If
     End Sub
 
@@ -107,6 +109,13 @@ Friend Module Clicks
 
     Sub DoubleClick(ByVal target As Control)
         Raise(target, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
+    End Sub
+
+    ''' <summary>Types a name into an open file dialog and presses its open button.</summary>
+    Sub Pick(ByVal dialog As FileDialog, ByVal name As String)
+        Const Hidden = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        CType(GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(dialog), ComboBox).Text = name
+        CType(GetType(FileDialog).GetField("openSaveButton", Hidden).GetValue(dialog), Button).PerformClick()
     End Sub
 
     Private Sub Raise(ByVal target As Control, ByVal method As String, ByVal args As EventArgs)
