@@ -81,7 +81,6 @@ Friend Class Dialogs
 
     Private Sub Answer(ByVal open As Form)
         Dim box = open.GetType()
-        Const Hidden = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         If box.Name = "MessageBoxForm" Then
             Messages.Add(CStr(box.GetField("msgbox_text", Hidden).GetValue(open)))
             If answers.Count > 0 Then
@@ -102,6 +101,8 @@ Friend Class Dialogs
 End Class
 
 Friend Module Clicks
+    Friend Const Hidden = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+
     ''' <summary>Clicks a control as the user does, through its events.</summary>
     Sub Click(ByVal target As Control)
         Raise(target, "OnClick", EventArgs.Empty)
@@ -113,12 +114,11 @@ Friend Module Clicks
 
     ''' <summary>Types a name into an open file dialog and presses its open button.</summary>
     Sub Pick(ByVal dialog As FileDialog, ByVal name As String)
-        Const Hidden = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         CType(GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(dialog), ComboBox).Text = name
         CType(GetType(FileDialog).GetField("openSaveButton", Hidden).GetValue(dialog), Button).PerformClick()
     End Sub
 
     Private Sub Raise(ByVal target As Control, ByVal method As String, ByVal args As EventArgs)
-        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {args})
+        GetType(Control).GetMethod(method, Hidden).Invoke(target, {args})
     End Sub
 End Module
