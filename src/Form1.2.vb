@@ -180,8 +180,8 @@ Partial Public Class Form1
 
                 EOF = sr.ReadLine
                 ' The loop also stops at the first blank line, because VB treats "" as equal to
-                ' vbNullString. Only the 備考 section below can carry blank lines, since it is read
-                ' with ReadToEnd.
+                ' vbNullString. Only the 備考 section below can carry blank lines, since it reads every
+                ' line to the end of the file (the file's last line break is not part of the notes).
                 Do Until EOF = vbNullString
                     ' Each line before 備考 must be at least two characters long, because the prefix
                     ' test takes the first two characters. Substring(3) skips the two-character
@@ -199,8 +199,11 @@ Partial Public Class Form1
 
                     ElseIf EOF.Substring(0, 2) = "備考" Then
                         TextBox206.Text = EOF.Substring(3)
-                        EOF = sr.ReadToEnd()
-                        TextBox206.Text = TextBox206.Text & vbCrLf & EOF
+                        EOF = sr.ReadLine
+                        Do Until EOF Is Nothing
+                            TextBox206.Text = TextBox206.Text & vbCrLf & EOF
+                            EOF = sr.ReadLine
+                        Loop
                         Exit Do
                     End If
                     EOF = sr.ReadLine

@@ -55,14 +55,18 @@ Public Class RecordTests
     Public Sub ASavedEditIsReadBackTheSame()
         Using place As New Workplace()
             Dim form = OpenCustomer(place)
-            form.TextBox204.Text = "03-9999"
-            Using New Dialogs()
-                Click(form.Button1)
-            End Using
-            Assert.Contains("電話:03-9999", File.ReadAllLines(Info(place, "顧客03"), Text.Encoding.Default))
-            Click(form.Label101)
-            Assert.Equal({"顧客03", "東京都", "03-9999"}, {form.TextBox201.Text, form.TextBox203.Text, form.TextBox204.Text})
-            Assert.Equal({"一行目", "二行目"}, form.TextBox206.Lines.Take(2))
+            For Each phone In {"03-9999", "03-8888"}
+                form.TextBox204.Text = phone
+                Using New Dialogs()
+                    Click(form.Button1)
+                End Using
+                Click(form.Label101)
+            Next
+            Dim lines = File.ReadAllLines(Info(place, "顧客03"), Text.Encoding.Default)
+            Assert.Contains("電話:03-8888", lines)
+            Assert.Equal({"備考:一行目", "二行目"}, lines.Skip(lines.Length - 2))
+            Assert.Equal({"顧客03", "東京都", "03-8888"}, {form.TextBox201.Text, form.TextBox203.Text, form.TextBox204.Text})
+            Assert.Equal("一行目" & vbCrLf & "二行目", form.TextBox206.Text)
         End Using
     End Sub
 
