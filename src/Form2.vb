@@ -52,7 +52,7 @@ Public Class Form2
             sw.WriteLine("サブフォルダ5" & ":" & "5")
             sw.WriteLine()
             sw.Close()
-        Catch ex As System.IO.IOException
+        Catch ex As Exception
             MessageBox.Show("有効なフォルダのアドレスを入力してください。", "メッセージ", MessageBoxButtons.OK)
             TextBox1.Text = newDirbk
             Exit Sub

@@ -3,13 +3,17 @@ Public Class FirstRunTests
     Public Sub FirstRunMakesTheMainFolderAndFormOneShowsItsFiveTabs()
         Using place As New Workplace(withSettings:=False)
             Dim main = place.Main
-            Using New Dialogs(Sub(dialog)
-                                  Dim setup = TryCast(dialog, telreria.Form2)
-                                  If setup Is Nothing Then Return
-                                  setup.TextBox1.Text = main
-                                  setup.Button2.PerformClick()
-                              End Sub)
+            Dim tries = 0
+            ' The first try gives only spaces, which no folder path can be.
+            Using answers As New Dialogs(Sub(dialog)
+                                             Dim setup = TryCast(dialog, telreria.Form2)
+                                             If setup Is Nothing Then Return
+                                             tries += 1
+                                             setup.TextBox1.Text = If(tries = 1, "   ", main)
+                                             setup.Button2.PerformClick()
+                                         End Sub)
                 place.Open()
+                Assert.Contains("有効なフォルダのアドレスを入力してください。", answers.Messages)
             End Using
             For Each category In {"一般顧客", "取引先", "下請業者", "4", "5"}
                 Assert.True(Directory.Exists(Path.Combine(main, category)), category)

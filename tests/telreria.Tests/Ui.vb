@@ -89,9 +89,13 @@ Friend Class Dialogs
                 CType(box.GetField("buttons", Hidden).GetValue(open), Button())(0).PerformClick()
             End If
         ElseIf onDialog IsNot Nothing Then
-            onDialog(open)
-            ' A dialog that was not ready for it yet is tried again on the next tick.
-            If open.Visible Then handled.Remove(open)
+            ' A dialog that was not ready for it yet, or that it failed on, is tried again on the
+            ' next tick.
+            Try
+                onDialog(open)
+            Finally
+                If open.Visible Then handled.Remove(open)
+            End Try
         End If
     End Sub
 
