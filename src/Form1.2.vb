@@ -268,9 +268,9 @@ Partial Public Class Form1
     ''' <summary>
     ''' No = 1 saves the edit boxes (TextBox201..207). No = 2 saves the new-entry boxes
     ''' (TextBox0201..0207), with the category taken from ComboBox1. Any other value leaves the box
-    ''' variables Nothing.
+    ''' variables Nothing. Returns False when the name is refused because its folder exists.
     ''' </summary>
-    Private Sub 情報記録(ByVal No As Integer)
+    Private Function 情報記録(ByVal No As Integer) As Boolean
         Dim wfstr As String
         Dim sw As System.IO.StreamWriter
         Dim Fname1, Fname2, Fname3, Fname4, Fname5, Fname6, Fname7 As System.Windows.Forms.TextBox
@@ -311,7 +311,7 @@ Partial Public Class Form1
                     shinki.Visible = True
                 End If
                 Fname1.Focus()
-                Exit Sub
+                Return False
             ElseIf No = 1 Then
                 wfstr = MainF & "\" & Fname2.Text & "\" & txt201
                 My.Computer.FileSystem.RenameDirectory(wfstr, Fname1.Text)
@@ -371,8 +371,8 @@ Partial Public Class Form1
             Case SubF05
                 顧客リスト(5, 0)
         End Select
-
-    End Sub
+        Return True
+    End Function
 
     ''' <summary>
     ''' Any show or hide with pending edits prompts once. ch is cleared on either answer, so after
@@ -533,7 +533,8 @@ Partial Public Class Form1
                 TextBox0201.Focus()
                 Exit Sub
             End If
-            Call 情報記録(2)
+            ' A refused name leaves the entry on screen to be corrected.
+            If Not 情報記録(2) Then Exit Sub
             Call vsb()
             sentaku.Visible = True
             ch = False

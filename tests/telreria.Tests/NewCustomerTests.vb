@@ -33,6 +33,7 @@ Public Class NewCustomerTests
                 Click(form.Button5)
                 Assert.Equal({"同じ名称が存在します。別の名称を入力してください…"}, answers.Messages)
             End Using
+            Assert.True(form.shinki.Visible AndAlso Not form.sentaku.Visible)
             Assert.Equal("名称:既存", File.ReadAllText(Path.Combine(folder, "既存_情報.txt")))
 
             Fill(form, "")
