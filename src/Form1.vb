@@ -237,10 +237,11 @@ Partial Public Class Form1
             Case 0
                 cnt = 0
                 For Each dis In fis
-                    PathArr(cnt) = CStr(dis.LastWriteTime)
-                    ' A 19-character date text gets one space and any other length gets two. For
-                    ' 19- and 18-character dates, the date part then fills exactly 20 characters,
-                    ' and the Substring(20) and Length - 20 calls below depend on that width.
+                    PathArr(cnt) = dis.LastWriteTime.ToString("yyyy/MM/dd HH:mm:ss")
+                    ' The date text has a two-digit hour, so its text order is its time order. A
+                    ' 19-character date text gets one space and any other length gets two. The date
+                    ' part then fills exactly 20 characters, and the Substring(20) and Length - 20
+                    ' calls below depend on that width.
                     If PathArr(cnt).Length = 19 Then
                         PathArr(cnt) = PathArr(cnt) & " " & dis.Name
                     Else
@@ -252,7 +253,7 @@ Partial Public Class Form1
             Case 1
                 cnt = 0
                 For Each dis In fis
-                    PathArr(cnt) = CStr(dis.LastWriteTime)
+                    PathArr(cnt) = dis.LastWriteTime.ToString("yyyy/MM/dd HH:mm:ss")
                     If PathArr(cnt).Length = 19 Then
                         ' The name goes first so the text sort orders by name. The 20-character
                         ' date part sits at the end and is cut off again with Length - 20.

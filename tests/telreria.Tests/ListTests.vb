@@ -47,10 +47,12 @@ Public Class ListTests
             place.Customer("一般顧客", "あ", New DateTime(2026, 1, 1, 10, 0, 0))
             place.Customer("一般顧客", "う", New DateTime(2026, 3, 1, 10, 0, 0))
             place.Customer("一般顧客", "い", New DateTime(2026, 2, 1, 10, 0, 0))
+            place.Customer("一般顧客", "え", New DateTime(2026, 1, 1, 9, 0, 0))
             Dim form = place.Open()
-            Assert.Equal({"う", "い", "あ"}, Names(form))
+            Assert.Equal({"う", "い", "あ", "え"}, Names(form))
+            Assert.Equal("2026/01/01 09:00:00", form.Label204.Text)
             form.RadioButton2.Checked = True
-            Assert.Equal({"あ", "い", "う"}, Names(form))
+            Assert.Equal({"あ", "い", "う", "え"}, Names(form))
         End Using
     End Sub
 
