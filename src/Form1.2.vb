@@ -648,9 +648,10 @@ Partial Public Class Form1
             Exit Sub
         End If
         ' ii is one past the last ".", and i is one past the last "\" or "/" (file dialogs give "/" under
-        ' Mono). For "C:\t\a.b.xlsx" the extension is ".xlsx" and the base is "a.b".
+        ' Mono). For "C:\t\a.b.xlsx" the extension is ".xlsx" and the base is "a.b". A "." only in a
+        ' folder name, as in "C:\t.d\a", is no extension.
         ii = Fname1.LastIndexOf(".") + 1
-        If ii = 0 Then
+        If ii <= Fname1.LastIndexOfAny({"\"c, "/"c}) + 1 Then
             MessageBox.Show("拡張子のないファイルなので開けませんでした。設定しなおしてください。", "お知らせ", MessageBoxButtons.OK)
             Exit Sub
         End If
@@ -669,9 +670,14 @@ Partial Public Class Form1
         End If
 
         ' Two copies made within the same second get the same name. File.Copy does not overwrite,
-        ' so the error is skipped and the existing copy is opened.
+        ' so the error is skipped and the existing copy is opened. A copy that failed otherwise is
+        ' reported.
         On Error Resume Next
         System.IO.File.Copy(Fname1, wfstr)
+        If System.IO.File.Exists(wfstr) = False Then
+            MessageBox.Show("書類を作成できませんでした。", "お知らせ", MessageBoxButtons.OK)
+            Exit Sub
+        End If
 
         Process1.StartInfo.FileName = wfstr
         Process1.Start()
