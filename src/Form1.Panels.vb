@@ -153,8 +153,6 @@ Partial Public Class Form1
         Dim EOF As String
         Dim sr As System.IO.StreamReader
         Dim f_info As String
-        Dim i, NNo As Integer
-        Dim txt0(7) As String
         Dim SubF As String = ""
 
         Select Case tbpg
@@ -510,13 +508,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button201_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button201.Click
-        Dim uril As String = TextBox207.Text
         On Error Resume Next
         ' The address goes to the clipboard so it can be pasted on the map page. Clipboard or
         ' launch errors are skipped silently.
         System.Windows.Forms.Clipboard.SetDataObject(TextBox203.Text, True)
 
-        Process1.StartInfo.FileName = uril
+        Process1.StartInfo.FileName = TextBox207.Text
         Process1.Start()
     End Sub
 
@@ -619,7 +616,6 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub 書類表示(ByVal Fname1 As String)
         Dim wfstr As String
-        Dim No As Integer = -1
         Dim i, ii As Integer
 
         If TextBox201.Text = "" Then
@@ -657,7 +653,6 @@ Partial Public Class Form1
         End If
 
         Dim ff As String = Fname1.Substring(ii - 1)
-        No = -1
 
         i = Fname1.LastIndexOfAny({"\"c, "/"c}) + 1
 
@@ -827,8 +822,6 @@ Partial Public Class Form1
     Private Sub 分類リスト()
         Dim dir0 As System.IO.DirectoryInfo
         Dim di As System.IO.DirectoryInfo()
-        Dim i, ii As Integer
-        Dim a(7) As String
 
         ComboBox2.Items.Clear()
 

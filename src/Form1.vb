@@ -720,9 +720,7 @@ Partial Public Class Form1
 
     Private Sub 設定記録()
         Dim sw As System.IO.StreamWriter
-        Dim lb As String
 
-        lb = MainF
         Dim So As System.Int32
         If RadioButton1.Checked = True Then
             So = 0

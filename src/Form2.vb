@@ -5,7 +5,6 @@ Public Class Form2
     Public Cltdir As String = System.IO.Directory.GetCurrentDirectory() 'カレントディレクトリ初期化
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim newDir As String = TextBox1.Text
-        Dim newDirbk As String = TextBox1.Text
         ' An empty entry refills the box with the current directory and keeps the form open.
         If TextBox1.Text = "" Then
             MessageBox.Show("有効なアドレスを入力してください。", "メッセージ", MessageBoxButtons.OK)
@@ -54,7 +53,7 @@ Public Class Form2
             sw.Close()
         Catch ex As Exception
             MessageBox.Show("有効なフォルダのアドレスを入力してください。", "メッセージ", MessageBoxButtons.OK)
-            TextBox1.Text = newDirbk
+            TextBox1.Text = newDir
             Exit Sub
         End Try
 
@@ -63,11 +62,9 @@ Public Class Form2
     End Sub
 
     Private Sub Form2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Dim dirName As String
-        dirName = Cltdir
         ' Closing without a settings file ends the whole application through End, which also skips
         ' the directory restore below.
-        If Not File.Exists(dirName & "\設定.txt") Then
+        If Not File.Exists(Cltdir & "\設定.txt") Then
             End
         End If
         System.IO.Directory.SetCurrentDirectory(Cltdir)
