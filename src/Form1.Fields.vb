@@ -19,7 +19,7 @@ Partial Public Class Form1
     Private SubF03 As String = ""
     Private SubF04 As String = ""
     Private SubF05 As String = ""
-    Private ch As Boolean '日付選択中を示すフラグ
+    Private ch As Boolean '未保存の変更を示すフラグ
     Private ch2 As Boolean = False
     Private txt201 As String '読み込んだ顧客名称
     Private No3 As Integer 'ComboBox2 が埋める分類の欄

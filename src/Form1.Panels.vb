@@ -150,7 +150,7 @@ Partial Public Class Form1
     ''' happens when the category folder is missing.
     ''' </summary>
     Private Sub 宛先読込(ByVal latx As String, ByRef tbpg As Integer)
-        Dim EOF As String
+        Dim line As String
         Dim sr As System.IO.StreamReader
         Dim f_info As String
         Dim SubF As String = ""
@@ -176,35 +176,35 @@ Partial Public Class Form1
             If System.IO.File.Exists(f_info) Then
                 sr = New System.IO.StreamReader(f_info, System.Text.Encoding.Default)
 
-                EOF = sr.ReadLine
+                line = sr.ReadLine
                 ' The loop also stops at the first blank line, because VB treats "" as equal to
                 ' vbNullString. Only the 備考 section below can carry blank lines, since it reads every
                 ' line to the end of the file (the file's last line break is not part of the notes).
-                Do Until EOF = vbNullString
+                Do Until line = vbNullString
                     ' Each line before 備考 must be at least two characters long, because the prefix
                     ' test takes the first two characters. Substring(3) skips the two-character
                     ' key and the ":" written by 情報記録, so "電話:123" gives "123".
-                    If EOF.Substring(0, 2) = "名称" Then
-                        TextBox201.Text = EOF.Substring(3)
-                    ElseIf EOF.Substring(0, 2) = "住所" Then
-                        TextBox203.Text = EOF.Substring(3)
-                    ElseIf EOF.Substring(0, 2) = "電話" Then
-                        TextBox204.Text = EOF.Substring(3)
-                    ElseIf EOF.Length >= 4 AndAlso EOF.Substring(0, 4) = "ファクス" Then
-                        TextBox205.Text = EOF.Substring(5)
-                    ElseIf EOF.Substring(0, 2) = "地図" Then
-                        TextBox207.Text = EOF.Substring(3)
+                    If line.Substring(0, 2) = "名称" Then
+                        TextBox201.Text = line.Substring(3)
+                    ElseIf line.Substring(0, 2) = "住所" Then
+                        TextBox203.Text = line.Substring(3)
+                    ElseIf line.Substring(0, 2) = "電話" Then
+                        TextBox204.Text = line.Substring(3)
+                    ElseIf line.Length >= 4 AndAlso line.Substring(0, 4) = "ファクス" Then
+                        TextBox205.Text = line.Substring(5)
+                    ElseIf line.Substring(0, 2) = "地図" Then
+                        TextBox207.Text = line.Substring(3)
 
-                    ElseIf EOF.Substring(0, 2) = "備考" Then
-                        TextBox206.Text = EOF.Substring(3)
-                        EOF = sr.ReadLine
-                        Do Until EOF Is Nothing
-                            TextBox206.Text = TextBox206.Text & vbCrLf & EOF
-                            EOF = sr.ReadLine
+                    ElseIf line.Substring(0, 2) = "備考" Then
+                        TextBox206.Text = line.Substring(3)
+                        line = sr.ReadLine
+                        Do Until line Is Nothing
+                            TextBox206.Text = TextBox206.Text & vbCrLf & line
+                            line = sr.ReadLine
                         Loop
                         Exit Do
                     End If
-                    EOF = sr.ReadLine
+                    line = sr.ReadLine
                 Loop
                 sr.Close()
             Else
@@ -271,61 +271,61 @@ Partial Public Class Form1
     Private Function 情報記録(ByVal No As Integer) As Boolean
         Dim wfstr As String
         Dim sw As System.IO.StreamWriter
-        Dim Fname1, Fname2, Fname3, Fname4, Fname5, Fname6, Fname7 As System.Windows.Forms.TextBox
+        Dim nameBox, categoryBox, addressBox, phoneBox, faxBox, notesBox, mapBox As System.Windows.Forms.TextBox
 
         Select Case No
             Case 1
-                Fname1 = TextBox201
-                Fname2 = TextBox202
-                Fname3 = TextBox203
-                Fname4 = TextBox204
-                Fname5 = TextBox205
-                Fname6 = TextBox206
-                Fname7 = TextBox207
+                nameBox = TextBox201
+                categoryBox = TextBox202
+                addressBox = TextBox203
+                phoneBox = TextBox204
+                faxBox = TextBox205
+                notesBox = TextBox206
+                mapBox = TextBox207
             Case 2
-                Fname1 = TextBox0201
+                nameBox = TextBox0201
                 TextBox202.Text = ComboBox1.Text
-                Fname2 = TextBox202
-                Fname3 = TextBox0203
-                Fname4 = TextBox0204
-                Fname5 = TextBox0205
-                Fname6 = TextBox0206
-                Fname7 = TextBox0207
+                categoryBox = TextBox202
+                addressBox = TextBox0203
+                phoneBox = TextBox0204
+                faxBox = TextBox0205
+                notesBox = TextBox0206
+                mapBox = TextBox0207
                 txt201 = TextBox0201.Text
         End Select
 
-        wfstr = MainF & "\" & Fname2.Text & "\" & Fname1.Text
+        wfstr = MainF & "\" & categoryBox.Text & "\" & nameBox.Text
 
         ' For an edit, the collision check runs only when the name differs from the loaded one. A
         ' new entry is always checked, so it can never take over an existing folder.
-        If txt201 <> Fname1.Text Or No = 2 Then
+        If txt201 <> nameBox.Text Or No = 2 Then
             If System.IO.Directory.Exists(wfstr) Then
                 MessageBox.Show("同じ名称が存在します。別の名称を入力してください…", "お知らせ", MessageBoxButtons.OK)
                 Call vsb()
-                Fname1.Text = txt201
+                nameBox.Text = txt201
                 If No = 1 Then
                     atesaki.Visible = True
                 ElseIf No = 2 Then
                     shinki.Visible = True
                 End If
-                Fname1.Focus()
+                nameBox.Focus()
                 Return False
             ElseIf No = 1 Then
-                wfstr = MainF & "\" & Fname2.Text & "\" & txt201
-                My.Computer.FileSystem.RenameDirectory(wfstr, Fname1.Text)
-                wfstr = MainF & "\" & Fname2.Text & "\" & Fname1.Text
+                wfstr = MainF & "\" & categoryBox.Text & "\" & txt201
+                My.Computer.FileSystem.RenameDirectory(wfstr, nameBox.Text)
+                wfstr = MainF & "\" & categoryBox.Text & "\" & nameBox.Text
                 If System.IO.File.Exists(wfstr & "\" & txt201 & "_情報.txt") Then
-                    My.Computer.FileSystem.RenameFile(wfstr & "\" & txt201 & "_情報.txt", Fname1.Text & "_情報.txt")
+                    My.Computer.FileSystem.RenameFile(wfstr & "\" & txt201 & "_情報.txt", nameBox.Text & "_情報.txt")
                 End If
             End If
         End If
 
-        wfstr = MainF & "\" & Fname2.Text & "\" & Fname1.Text
+        wfstr = MainF & "\" & categoryBox.Text & "\" & nameBox.Text
         If System.IO.Directory.Exists(wfstr) = False Then
             System.IO.Directory.CreateDirectory(wfstr)
         End If
 
-        wfstr = MainF & "\" & Fname2.Text & "\" & Fname1.Text & "\" & Fname1.Text & "_情報.txt"
+        wfstr = MainF & "\" & categoryBox.Text & "\" & nameBox.Text & "\" & nameBox.Text & "_情報.txt"
 
         ' False overwrites the file. Encoding.Default must stay the same as the reader's encoding
         ' in 宛先読込, or the keys will not match on reload.
@@ -333,15 +333,15 @@ Partial Public Class Form1
 
         ' The "key:value" format and this line order must match the offsets and the 備考-last rule
         ' in 宛先読込.
-        sw.WriteLine("名称:" & Fname1.Text)
-        sw.WriteLine("住所:" & Fname3.Text)
-        sw.WriteLine("電話:" & Fname4.Text)
-        sw.WriteLine("ファクス:" & Fname5.Text)
-        sw.WriteLine("地図:" & Fname7.Text)
-        sw.WriteLine("備考:" & Fname6.Text)
+        sw.WriteLine("名称:" & nameBox.Text)
+        sw.WriteLine("住所:" & addressBox.Text)
+        sw.WriteLine("電話:" & phoneBox.Text)
+        sw.WriteLine("ファクス:" & faxBox.Text)
+        sw.WriteLine("地図:" & mapBox.Text)
+        sw.WriteLine("備考:" & notesBox.Text)
         sw.Close()
 
-        wfstr = MainF & "\" & Fname2.Text & "\" & Fname1.Text
+        wfstr = MainF & "\" & categoryBox.Text & "\" & nameBox.Text
         If System.IO.Directory.Exists(wfstr & "\書類") = False Then
             System.IO.Directory.CreateDirectory(wfstr & "\書類")
         End If
@@ -355,9 +355,9 @@ Partial Public Class Form1
 
         MainNo = 1
 
-        ' Only the list whose category matches Fname2 is rebuilt. A category equal to none of
+        ' Only the list whose category matches categoryBox is rebuilt. A category equal to none of
         ' SubF01..05 refreshes no list.
-        Select Case Fname2.Text
+        Select Case categoryBox.Text
             Case SubF01
                 顧客リスト(1, 0)
             Case SubF02
@@ -393,7 +393,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub リストビュー()
-        Dim dirStr As System.IO.FileInfo()
+        Dim files As System.IO.FileInfo()
         Dim fi0 As System.IO.FileInfo
         Dim di As System.IO.DirectoryInfo()
         Dim dir0 As System.IO.DirectoryInfo
@@ -410,14 +410,14 @@ Partial Public Class Form1
             ListView1.Columns.Add("date", 152)
             ListView1.Columns.Add("更新日", 160)
             dir0 = New System.IO.DirectoryInfo(wfstr)
-            dirStr = dir0.GetFiles()
+            files = dir0.GetFiles()
             di = dir0.GetDirectories()
             For Each dir0 In di
                 Dim lvItem0 As New System.Windows.Forms.ListViewItem(dir0.Name & "(フォルダ)")
                 lvItem0.SubItems.Add(dir0.LastWriteTime)
                 ListView1.Items.Add(lvItem0)
             Next dir0
-            For Each fi0 In dirStr
+            For Each fi0 In files
                 Dim lvItem As New System.Windows.Forms.ListViewItem(fi0.Name)
                 lvItem.SubItems.Add(fi0.LastWriteTime)
                 ListView1.Items.Add(lvItem)
@@ -431,14 +431,14 @@ Partial Public Class Form1
             ListView2.Columns.Add("date", 152)
             ListView2.Columns.Add("更新日", 160)
             dir0 = New System.IO.DirectoryInfo(wfstr)
-            dirStr = dir0.GetFiles()
+            files = dir0.GetFiles()
             di = dir0.GetDirectories()
             For Each dir0 In di
                 Dim lvItem0 As New System.Windows.Forms.ListViewItem(dir0.Name & "(フォルダ)")
                 lvItem0.SubItems.Add(dir0.LastWriteTime)
                 ListView2.Items.Add(lvItem0)
             Next dir0
-            For Each fi0 In dirStr
+            For Each fi0 In files
                 Dim lvItem As New System.Windows.Forms.ListViewItem(fi0.Name)
                 lvItem.SubItems.Add(fi0.LastWriteTime)
                 ListView2.Items.Add(lvItem)
@@ -652,13 +652,13 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        Dim ff As String = Fname1.Substring(ii - 1)
+        Dim ext As String = Fname1.Substring(ii - 1)
 
         i = Fname1.LastIndexOfAny({"\"c, "/"c}) + 1
 
         wfstr = Fname1.Substring(i, ii - i - 1)
 
-        wfstr = MainF & "\" & TextBox202.Text & "\" & TextBox201.Text & "\書類\" & wfstr & "_" & TextBox201.Text & "_" & DateTime.Now.ToString("yyyyMMddHHmmss") & ff
+        wfstr = MainF & "\" & TextBox202.Text & "\" & TextBox201.Text & "\書類\" & wfstr & "_" & TextBox201.Text & "_" & DateTime.Now.ToString("yyyyMMddHHmmss") & ext
 
         If System.IO.Directory.Exists(MainF & "\" & TextBox202.Text & "\" & TextBox201.Text & "\書類") = False Then
             System.IO.Directory.CreateDirectory(MainF & "\" & TextBox202.Text & "\" & TextBox201.Text & "\書類")

@@ -589,10 +589,10 @@ Partial Public Class Form1
         Dim stra As String
         ' On Error Resume Next below covers the whole method, so a missing file or a line shorter
         ' than the key being tested does not stop loading.
-        Dim files As String = System.IO.Directory.GetCurrentDirectory() & "\設定.txt"
+        Dim fileName As String = System.IO.Directory.GetCurrentDirectory() & "\設定.txt"
         'ファイルを開く
         On Error Resume Next
-        sr = New System.IO.StreamReader(files, System.Text.Encoding.Default)
+        sr = New System.IO.StreamReader(fileName, System.Text.Encoding.Default)
         Dim So As System.Int32
 
         stra = sr.ReadLine()
