@@ -753,7 +753,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub shorui8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles shorui8.Click
-        Dim Fname1 As String
         On Error Resume Next
         ' A missing template folder makes the button do nothing.
         If System.IO.Directory.Exists(TextBox3118.Text) = False Then
@@ -762,8 +761,7 @@ Partial Public Class Form1
         OpenFileDialog1.InitialDirectory = TextBox3118.Text
         OpenFileDialog1.FileName = ""
         If (OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK) Then
-            Fname1 = OpenFileDialog1.FileName
-            書類表示(Fname1)
+            書類表示(OpenFileDialog1.FileName)
         End If
     End Sub
 
